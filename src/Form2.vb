@@ -1,0 +1,39 @@
+Imports System.IO
+Imports System.Net
+Public Class Form2
+    ''' <summary>
+    ''' WithEvents hooks the Handles clause below to each WebClient assigned here.
+    ''' </summary>
+    Public WithEvents Downloading As WebClient
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim fbd As New FolderBrowserDialog()
+        ' With no folder set yet, this click only picks one; the next click starts the download.
+        If (Form1.TextBox2.Text = "") Then
+
+
+            If (fbd.ShowDialog() = DialogResult.OK) Then
+
+                Form1.TextBox2.Text = fbd.SelectedPath
+            End If
+        ElseIf (File.Exists(Form1.TextBox2.Text & "\Data\Patch-A.MPQ")) = True Then
+            MsgBox("You already got a Patch-A.MPQ, If you're not sure that it's the correct one click delete button.", vbOKOnly, "Patch-A.MPQ Exist")
+        Else
+            Downloading = New WebClient
+            Downloading.DownloadFileAsync(New Uri("https://patches.example/wotlk/Patch-A.MPQ"), Form1.TextBox2.Text & "\Data\Patch-A.MPQ")
+        End If
+        ' Runs after every branch, so the chosen folder is kept for the next session.
+        If (My.Settings.mysave <> Form1.TextBox2.Text) Then
+            My.Settings.mysave = Form1.TextBox2.Text
+            My.Settings.Save()
+        End If
+    End Sub
+    Private Sub WC_DownloadProgressChanged(sender As Object, e As System.Net.DownloadProgressChangedEventArgs) Handles Downloading.DownloadProgressChanged
+
+        ' ProgressPercentage runs 0 to 100, matching the bar's default range.
+        ProgressBar1.Value = e.ProgressPercentage
+    End Sub
+End Class
