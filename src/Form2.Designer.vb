@@ -26,6 +26,7 @@ Partial Class Form2
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
+        Me.Button3 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Button1
@@ -53,6 +54,15 @@ Partial Class Form2
         Me.ProgressBar1.Size = New System.Drawing.Size(245, 23)
         Me.ProgressBar1.TabIndex = 2
         '
+        'Button3
+        '
+        Me.Button3.Location = New System.Drawing.Point(259, 63)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(75, 23)
+        Me.Button3.TabIndex = 3
+        Me.Button3.Text = "Delete"
+        Me.Button3.UseVisualStyleBackColor = True
+        '
         'Form2
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -60,6 +70,7 @@ Partial Class Form2
         Me.BackgroundImage = Global.JalsaTor.My.Resources.Resources._2
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(431, 169)
+        Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.ProgressBar1)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
@@ -76,4 +87,5 @@ Partial Class Form2
     Friend WithEvents Button1 As Button
     Friend WithEvents Button2 As Button
     Friend WithEvents ProgressBar1 As ProgressBar
+    Friend WithEvents Button3 As Button
 End Class

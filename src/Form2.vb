@@ -23,12 +23,17 @@ Public Class Form2
             MsgBox("You already got a Patch-A.MPQ, If you're not sure that it's the correct one click delete button.", vbOKOnly, "Patch-A.MPQ Exist")
         Else
             Downloading = New WebClient
-            Downloading.DownloadFileAsync(New Uri("https://patches.example/wotlk/Patch-A.MPQ"), Form1.TextBox2.Text & "\Data\Patch-A.MPQ")
+            Downloading.DownloadFileAsync(New Uri(My.Settings.patchurl), Form1.TextBox2.Text & "\Data\Patch-A.MPQ")
         End If
         ' Runs after every branch, so the chosen folder is kept for the next session.
         If (My.Settings.mysave <> Form1.TextBox2.Text) Then
             My.Settings.mysave = Form1.TextBox2.Text
             My.Settings.Save()
+        End If
+    End Sub
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        If File.Exists(Form1.TextBox2.Text & "\Data\Patch-A.MPQ") Then
+            File.Delete(Form1.TextBox2.Text & "\Data\Patch-A.MPQ")
         End If
     End Sub
     Private Sub WC_DownloadProgressChanged(sender As Object, e As System.Net.DownloadProgressChangedEventArgs) Handles Downloading.DownloadProgressChanged

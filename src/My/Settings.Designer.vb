@@ -55,6 +55,15 @@ Namespace My
                 Me("mysave") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://patches.example/wotlk/Patch-A.MPQ")>  _
+        Public ReadOnly Property patchurl() As String
+            Get
+                Return CType(Me("patchurl"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
