@@ -23,7 +23,7 @@ Public Class Form2
             MsgBox("You already got a Patch-A.MPQ, If you're not sure that it's the correct one click delete button.", vbOKOnly, "Patch-A.MPQ Exist")
         Else
             Downloading = New WebClient
-            Downloading.DownloadFileAsync(New Uri(My.Settings.patchurl), Form1.TextBox2.Text & "\Data\Patch-A.MPQ")
+            Downloading.DownloadFileAsync(New Uri(My.Settings.patchurl), Form1.TextBox2.Text & "\Data\Patch-A.MPQ", Form1.TextBox2.Text & "\Data\Patch-A.MPQ")
         End If
         ' Runs after every branch, so the chosen folder is kept for the next session.
         If (My.Settings.mysave <> Form1.TextBox2.Text) Then
@@ -40,5 +40,15 @@ Public Class Form2
 
         ' ProgressPercentage runs 0 to 100, matching the bar's default range.
         ProgressBar1.Value = e.ProgressPercentage
+    End Sub
+    Private Sub WC_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles Downloading.DownloadFileCompleted
+        DirectCast(sender, WebClient).Dispose()
+        ' A failed download says so and leaves no partial patch behind; UserState is the file it was writing.
+        If e.Error IsNot Nothing Then
+            If File.Exists(e.UserState) Then
+                File.Delete(e.UserState)
+            End If
+            MsgBox("Patch-A.MPQ wasn't downloaded: " & e.Error.GetBaseException().Message, vbOKOnly, "Patch-A.MPQ Download Failed")
+        End If
     End Sub
 End Class

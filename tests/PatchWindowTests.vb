@@ -31,27 +31,38 @@ Public Class PatchWindowTests
                                 End Sub
         closer.Start()
         window.Button1.PerformClick()
+        Dim deadline = DateTime.Now.AddSeconds(30)
+        Do While Not seen AndAlso DateTime.Now < deadline
+            Application.DoEvents()
+        Loop
         closer.Dispose()
         Return seen
+    End Function
+
+    ''' <summary>Points patchurl at a listener that answers once with the patch's length but only its first sent bytes, resetting the connection when that cuts the patch off.</summary>
+    Private Function Serve(patch As Byte(), sent As Integer) As TcpListener
+        Dim server As New TcpListener(IPAddress.Loopback, 0)
+        server.Start()
+        Task.Run(Sub()
+                     Using client = server.AcceptTcpClient(), stream = client.GetStream()
+                         client.LingerState = New LingerOption(sent < patch.Length, 0)
+                         Dim reader As New StreamReader(stream)
+                         Do While reader.ReadLine() <> ""
+                         Loop
+                         Dim head = Text.Encoding.ASCII.GetBytes("HTTP/1.0 200 OK" & vbCrLf & "Content-Length: " & patch.Length & vbCrLf & vbCrLf)
+                         stream.Write(head, 0, head.Length)
+                         stream.Write(patch, 0, sent)
+                     End Using
+                 End Sub)
+        JalsaTor.My.Settings("patchurl") = "http://127.0.0.1:" & CType(server.LocalEndpoint, IPEndPoint).Port & "/wotlk/Patch-A.MPQ"
+        Return server
     End Function
 
     <Fact>
     Public Sub DownloadFetchesThePatchWithProgressAndSavesTheFolder()
         Dim patch(1048575) As Byte
         Call New Random(1).NextBytes(patch)
-        Dim server As New TcpListener(IPAddress.Loopback, 0)
-        server.Start()
-        Task.Run(Sub()
-                     Using client = server.AcceptTcpClient(), stream = client.GetStream()
-                         Dim reader As New StreamReader(stream)
-                         Do While reader.ReadLine() <> ""
-                         Loop
-                         Dim head = Text.Encoding.ASCII.GetBytes("HTTP/1.0 200 OK" & vbCrLf & "Content-Length: " & patch.Length & vbCrLf & vbCrLf)
-                         stream.Write(head, 0, head.Length)
-                         stream.Write(patch, 0, patch.Length)
-                     End Using
-                 End Sub)
-        JalsaTor.My.Settings("patchurl") = "http://127.0.0.1:" & CType(server.LocalEndpoint, IPEndPoint).Port & "/wotlk/Patch-A.MPQ"
+        Dim server = Serve(patch, patch.Length)
         window.Button1.PerformClick()
         Dim deadline = DateTime.Now.AddSeconds(30)
         Do While (window.Downloading.IsBusy OrElse window.ProgressBar1.Value < 100) AndAlso DateTime.Now < deadline
@@ -61,6 +72,15 @@ Public Class PatchWindowTests
         Assert.Equal(patch, File.ReadAllBytes(patchFile))
         Assert.Equal(100, window.ProgressBar1.Value)
         Assert.Equal(folder, JalsaTor.My.Settings.mysave)
+    End Sub
+
+    <Fact>
+    Public Sub DownloadCutOffSaysSoAndLeavesNoPartialPatch()
+        Dim patch(1048575) As Byte
+        Dim server = Serve(patch, patch.Length \ 2)
+        Assert.True(DownloadClosing("Patch-A.MPQ Download Failed"))
+        server.Stop()
+        Assert.False(File.Exists(patchFile))
     End Sub
 
     <Fact>
