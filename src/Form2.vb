@@ -19,7 +19,7 @@ Public Class Form2
 
                 Form1.TextBox2.Text = fbd.SelectedPath
             End If
-        ElseIf (File.Exists(Form1.TextBox2.Text & "\Data\Patch-A.MPQ")) = True Then
+        ElseIf File.Exists(Form1.TextBox2.Text & "\Data\Patch-A.MPQ") Then
             MsgBox("You already got a Patch-A.MPQ, If you're not sure that it's the correct one click delete button.", vbOKOnly, "Patch-A.MPQ Exist")
         Else
             Downloading = New WebClient
